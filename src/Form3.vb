@@ -453,8 +453,8 @@ Public Class Form3
             Form4.Label11.Text = str_score_E
             Form4.Label12.Text = str_score_P
             Form4.Label13.Text = "Op ID: " + str_op_id
-            Form4.Label14.Text = "Op ID: " + str_client_id
-            Form4.Label15.Text = "Op ID: " + str_test_date
+            Form4.Label14.Text = "Client ID: " + str_client_id
+            Form4.Label15.Text = "Date: " + str_test_date
             ' Hide rather than Close keeps every entry on this form for when it is shown again.
             ' Hide does not raise FormClosing, so Form1 is not closed here.
             Me.Hide()
@@ -506,9 +506,9 @@ Public Class Form3
     Private Sub calculate_scores()
         Dim int_temp As Integer
         Dim int_counter As Integer
-        ' reverse_scores changes int_data_S in place, so every call to calculate_scores flips
-        ' items 7, 8, 14 and 18 again, and a second call restores their earlier values. The sums
-        ' below must run after it so that G and A use the flipped values.
+        ' reverse_scores flips items 7, 8, 14 and 18 of int_data_S in place. The sums below must
+        ' run after it so that G and A use the flipped values; the second call after them flips
+        ' the items back, so the same answers give the same scores every time.
         reverse_scores()
         int_temp = 0
         For int_counter = 0 To 19
@@ -522,6 +522,7 @@ Public Class Form3
         int_score_A = int_data_S(2) + int_data_S(3) + int_data_S(7) + int_data_S(8) + int_data_S(13) + int_data_S(18)
         int_score_V = int_data_S(1) + int_data_S(12) + int_data_S(17)
         int_score_E = int_data_S(0) + int_data_S(4) + int_data_S(6) + int_data_S(9)
+        reverse_scores()
         int_temp = 0
         For int_counter = 0 To 14
             int_temp = int_temp + int_data_P(int_counter)

@@ -11,4 +11,90 @@ Public Class JobTests
                     End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Identify_the_session_keeps_the_typed_IDs_and_date_and_Next_shows_Form2()
+        Program.Start()
+        Dim f1 = Forms.Form1
+        Keyboard("type", "operator-id-longer-than-20", Function() f1.op_id.Text.Length = 20)
+        Keyboard("key", "Return", Function() f1.ActiveControl Is f1.client_id)
+        Keyboard("type", "cl2", Function() f1.client_id.Text = "cl2")
+        Keyboard("key", "Return", Function() f1.ActiveControl Is f1.test_date)
+        Keyboard("type", "01/02/2026-and-more", Function() f1.test_date.Text.Length = 10)
+        Assert.Equal("operator-id-longer-t", str_op_id)
+        Assert.Equal("cl2", str_client_id)
+        Assert.Equal("01/02/2026", str_test_date)
+        Program.Run(Sub()
+                        f1.Button1.PerformClick()
+                        Assert.False(f1.Visible)
+                        Assert.True(Forms.Form2.Visible)
+                        Assert.Same(Forms.Form2.text_Q1, Forms.Form2.ActiveControl)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Questionnaire_answers_are_stored_and_Next_shows_Form3()
+        Program.Start()
+        Program.Run(Sub()
+                        Forms.Form1.Button1.PerformClick()
+                        Fill(Forms.Form2, "12345123451234512345")
+                        Forms.Form2.Button1.PerformClick()
+                        Assert.Equal(New Integer() {1, 2, 3, 4, 5, 1, 2, 3, 4, 5, 1, 2, 3, 4, 5, 1, 2, 3, 4, 5}, int_data_S)
+                        Assert.False(Forms.Form2.Visible)
+                        Assert.True(Forms.Form3.Visible)
+                        Assert.Same(Forms.Form3.text_Q1, Forms.Form3.ActiveControl)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Problem_answers_are_stored_and_Back_shows_Form2_intact()
+        Program.Start()
+        Program.Run(Sub()
+                        Forms.Form1.Button1.PerformClick()
+                        Fill(Forms.Form2, "33333333333333333335")
+                        Forms.Form2.Button1.PerformClick()
+                        Fill(Forms.Form3, "123412341234124")
+                        Assert.Equal(New Integer() {1, 2, 3, 4, 1, 2, 3, 4, 1, 2, 3, 4, 1, 2, 4}, int_data_P)
+                        Forms.Form3.Button2.PerformClick()
+                        Assert.False(Forms.Form3.Visible)
+                        Assert.True(Forms.Form2.Visible)
+                        Assert.Equal("5", Box(Forms.Form2, 20).Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Score_shows_the_example_scores_and_the_session_lines()
+        Program.Start()
+        Program.Run(Sub()
+                        Score(New String("3"c, 20), New String("2"c, 15))
+                        Dim f4 = Forms.Form4
+                        Assert.True(f4.Visible)
+                        Assert.False(Forms.Form3.Visible)
+                        Assert.Equal("G = 51", f4.Label8.Text)
+                        Assert.Equal("51 18 9 12 30", Numbers(f4.Label8, f4.Label9, f4.Label10, f4.Label11, f4.Label12))
+                        Assert.Equal("G = 7", f4.Label1.Text)
+                        Assert.Equal("7 8 5 5 6", Numbers(f4.Label1, f4.Label2, f4.Label3, f4.Label4, f4.Label5))
+                        Assert.Equal("Op ID: op", f4.Label13.Text)
+                        Assert.Equal("Client ID: client", f4.Label14.Text)
+                        Assert.Equal("Date: 01/02/2026", f4.Label15.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Revisit_gives_the_same_scores_and_lines_again()
+        Program.Start()
+        Program.Run(Sub()
+                        Score("12345123451234512345", "123412341234124")
+                        Dim f4 = Forms.Form4
+                        Dim first_time = Numbers(f4.Label8, f4.Label9, f4.Label10, f4.Label11, f4.Label12, f4.Label1, f4.Label2, f4.Label3, f4.Label4, f4.Label5)
+                        f4.Button4.PerformClick()
+                        Assert.False(f4.Visible)
+                        Assert.True(Forms.Form3.Visible)
+                        Forms.Form3.Button1.PerformClick()
+                        Assert.Equal(first_time, Numbers(f4.Label8, f4.Label9, f4.Label10, f4.Label11, f4.Label12, f4.Label1, f4.Label2, f4.Label3, f4.Label4, f4.Label5))
+                        Assert.Equal("Op ID: op", f4.Label13.Text)
+                        Assert.Equal("Client ID: client", f4.Label14.Text)
+                        Assert.Equal("Date: 01/02/2026", f4.Label15.Text)
+                    End Sub)
+    End Sub
+
 End Class

@@ -15,7 +15,8 @@ Module Program
 
     ReadOnly Property Forms As Global.CrimepicsII.My.MyProject.MyForms
         Get
-            Return Global.CrimepicsII.My.MyProject.Forms
+            ' Each thread has its own default instances: these are the program thread's.
+            Return CType(invoker.Invoke(Function() Global.CrimepicsII.My.MyProject.Forms), Global.CrimepicsII.My.MyProject.MyForms)
         End Get
     End Property
 
@@ -32,9 +33,34 @@ Module Program
             invoker.BeginInvoke(New Action(AddressOf Windows.Forms.Application.ExitThread))
             Assert.True(HasEnded(10000))
         End If
+        ' A new program starts with its shared values unset.
+        For Each field In GetType(Global.CrimepicsII.SharedValues).GetFields()
+            Dim answers = TryCast(field.GetValue(Nothing), Array)
+            field.SetValue(Nothing, If(answers Is Nothing, Nothing, Array.CreateInstance(GetType(Integer), answers.Length)))
+        Next
         ended.Reset()
         start_signal.Set()
-        Run(Sub() Application.DoEvents())
+        Until(Function() Form.ActiveForm IsNot Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Lets the program's own message loop run until done, asked on its thread, is true, or for
+    ''' two seconds at most.
+    ''' </summary>
+    Sub Until(ByVal done As Func(Of Boolean))
+        Dim give_up = DateTime.Now.AddSeconds(2)
+        Do Until CBool(invoker.Invoke(done)) OrElse DateTime.Now > give_up
+            Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' Types on the display's keyboard through xdotool, as a user would (for example
+    ''' "type", "cl2" or "key", "Return"), then waits until done.
+    ''' </summary>
+    Sub Keyboard(ByVal action As String, ByVal keys As String, ByVal done As Func(Of Boolean))
+        Diagnostics.Process.Start("xdotool", action & " --delay 20 -- '" & keys & "'").WaitForExit()
+        Until(done)
     End Sub
 
     Function HasEnded(ByVal milliseconds As Integer) As Boolean
@@ -45,6 +71,34 @@ Module Program
     Sub Run(ByVal body As Action)
         invoker.Invoke(body)
     End Sub
+
+    Function Box(ByVal frm As Form, ByVal question As Integer) As TextBox
+        Return CType(frm.Controls("text_Q" & question), TextBox)
+    End Function
+
+    ''' <summary>Types answers(0) into Q1 of frm, answers(1) into Q2, and so on.</summary>
+    Sub Fill(ByVal frm As Form, ByVal answers As String)
+        For question = 1 To answers.Length
+            Box(frm, question).Text = answers(question - 1)
+        Next
+    End Sub
+
+    ''' <summary>Goes from Form1 through Form3's Next with this session and these answers.</summary>
+    Sub Score(ByVal answers_S As String, ByVal answers_P As String, Optional ByVal client As String = "client")
+        Forms.Form1.op_id.Text = "op"
+        Forms.Form1.client_id.Text = client
+        Forms.Form1.test_date.Text = "01/02/2026"
+        Forms.Form1.Button1.PerformClick()
+        Fill(Forms.Form2, answers_S)
+        Forms.Form2.Button1.PerformClick()
+        Fill(Forms.Form3, answers_P)
+        Forms.Form3.Button1.PerformClick()
+    End Sub
+
+    ''' <summary>The numbers that labels such as "G = 51" show, as "51 ...".</summary>
+    Function Numbers(ByVal ParamArray labels As Label()) As String
+        Return String.Join(" ", Array.ConvertAll(labels, Function(l) l.Text.Split("="c)(1).Trim()))
+    End Function
 
     Private Sub Serve(ByVal ready As ManualResetEvent)
         invoker = New Control()
