@@ -97,4 +97,99 @@ Public Class JobTests
                     End Sub)
     End Sub
 
+    Public Const Header As String = "Date, Operator ID,Client ID,Scaled G,Scaled A,Scaled V,Scaled E,Scaled P,Raw G,Raw A, Raw V, Raw E, Raw P"
+    Public Const Row As String = "01/02/2026,op,client,7,8,5,5,6,51,18,9,12,30"
+
+    ''' <summary>A new empty folder for the files that a test saves.</summary>
+    Public Shared Function Folder() As String
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString())
+        Directory.CreateDirectory(path)
+        Return path
+    End Function
+
+    <Fact>
+    Public Sub Save_writes_the_header_and_a_row_to_a_new_file()
+        Dim file = Path.Combine(Folder(), "results.csv")
+        Program.Start()
+        Program.Run(Sub() Score(New String("3"c, 20), New String("2"c, 15)))
+        Answer(Forms.Form4.Button1, "Save to File", "type " & file, "Save to File", "key Return")
+        Assert.Equal({Header, Row}, IO.File.ReadAllLines(file))
+    End Sub
+
+    <Fact>
+    Public Sub Print_writes_the_titled_page_and_puts_the_form_back()
+        Dim page = Path.Combine(Path.GetTempPath(), "document.png")
+        IO.File.Delete(page)
+        Program.Start()
+        Program.Run(Sub()
+                        Score(New String("3"c, 20), New String("2"c, 15))
+                        Dim f4 = Forms.Form4
+                        Dim places = New ArrayList()
+                        For Each ctl As Control In f4.Controls
+                            places.Add(ctl.Location)
+                        Next
+                        f4.Button2.PerformClick()
+                        Dim after = New ArrayList()
+                        For Each ctl As Control In f4.Controls
+                            after.Add(ctl.Location)
+                        Next
+                        Assert.Equal(places, after)
+                        Assert.True(f4.Button1.Visible AndAlso f4.Button2.Visible AndAlso f4.Button3.Visible AndAlso f4.Button4.Visible)
+                        Assert.False(f4.lab_cpics.Visible)
+                    End Sub)
+        Using image As New Bitmap(page)
+            ' The title stands in the strip at the top; the buttons, blue, are left out.
+            Assert.True(Dark(image, New Rectangle(200, 0, 150, 30)))
+            Assert.True(Dark(image, New Rectangle(12, 50, 70, 25)))
+            Assert.False(Enumerable.Range(0, image.Width * image.Height).Any(Function(i) image.GetPixel(i Mod image.Width, i \ image.Width).ToArgb() = Color.DodgerBlue.ToArgb()))
+        End Using
+    End Sub
+
+    Private Shared Function Dark(ByVal image As Bitmap, ByVal area As Rectangle) As Boolean
+        For x = area.Left To area.Right
+            For y = area.Top To area.Bottom
+                If image.GetPixel(x, y).GetBrightness() < 0.3 Then Return True
+            Next
+        Next
+        Return False
+    End Function
+
+    <Fact>
+    Public Sub New_client_clears_every_box_and_scores_the_next_client()
+        Program.Start()
+        Program.Run(Sub()
+                        Forms.Form1.Button1.Select()
+                        Score(New String("3"c, 20), New String("2"c, 15), "first")
+                        Forms.Form4.Button3.PerformClick()
+                        For Each frm In {CType(Forms.Form1, Form), Forms.Form2, Forms.Form3}
+                            For Each ctl As Control In frm.Controls
+                                If TypeOf ctl Is TextBox Then Assert.Equal("", ctl.Text)
+                            Next
+                        Next
+                        Assert.False(Forms.Form4.Visible)
+                        Assert.True(Forms.Form1.Visible)
+                        Assert.Same(Forms.Form1.op_id, Forms.Form1.ActiveControl)
+                        Score("12345123451234512345", "123412341234124", "second")
+                        Dim f4 = Forms.Form4
+                        Assert.Equal("44 18 8 13 37", Numbers(f4.Label8, f4.Label9, f4.Label10, f4.Label11, f4.Label12))
+                        Assert.Equal("Client ID: second", f4.Label14.Text)
+                    End Sub)
+    End Sub
+
+    <Theory>
+    <InlineData(1)>
+    <InlineData(2)>
+    <InlineData(3)>
+    <InlineData(4)>
+    Public Sub Quit_closing_any_window_ends_the_program(ByVal form As Integer)
+        Program.Start()
+        Program.Run(Sub()
+                        If form > 1 Then Forms.Form1.Button1.PerformClick()
+                        If form > 2 Then Fill(Forms.Form2, New String("3"c, 20)) : Forms.Form2.Button1.PerformClick()
+                        If form > 3 Then Fill(Forms.Form3, New String("2"c, 15)) : Forms.Form3.Button1.PerformClick()
+                    End Sub)
+        Xdotool("key alt+F4")
+        Assert.True(HasEnded(5000))
+    End Sub
+
 End Class

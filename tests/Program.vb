@@ -59,8 +59,29 @@ Module Program
     ''' "type", "cl2" or "key", "Return"), then waits until done.
     ''' </summary>
     Sub Keyboard(ByVal action As String, ByVal keys As String, ByVal done As Func(Of Boolean))
-        Diagnostics.Process.Start("xdotool", action & " --delay 20 -- '" & keys & "'").WaitForExit()
+        Xdotool(action & " --delay 20 -- '" & keys & "'")
         Until(done)
+    End Sub
+
+    ''' <summary>
+    ''' Presses button, whose click opens modal windows, and answers them in turn: once the window
+    ''' titled steps(0) is active, it types the xdotool keys steps(1), and so on; returns once the
+    ''' click is over.
+    ''' </summary>
+    Sub Answer(ByVal button As Button, ByVal ParamArray steps As String())
+        Dim click = invoker.BeginInvoke(New Action(AddressOf button.PerformClick))
+        For i = 0 To steps.Length - 1 Step 2
+            Dim title = steps(i)
+            Until(Function() Form.ActiveForm IsNot Nothing AndAlso Form.ActiveForm.Text = title)
+            Thread.Sleep(300)
+            Xdotool(steps(i + 1))
+        Next
+        Assert.True(click.AsyncWaitHandle.WaitOne(5000), "a window is still open")
+        invoker.EndInvoke(click)
+    End Sub
+
+    Sub Xdotool(ByVal arguments As String)
+        Diagnostics.Process.Start("timeout", "10 xdotool " & arguments).WaitForExit()
     End Sub
 
     Function HasEnded(ByVal milliseconds As Integer) As Boolean

@@ -122,4 +122,46 @@ Public Class RuleTests
                     End Sub)
     End Sub
 
+    ''' <summary>Scores the example answers and saves them, answering the windows with steps.</summary>
+    Private Shared Sub Save(ByVal file As String, ByVal ParamArray steps As String())
+        Program.Start()
+        Program.Run(Sub() Score(New String("3"c, 20), New String("2"c, 15)))
+        Answer(Forms.Form4.Button1, {"Save to File", "type " & file, "Save to File"}.Concat(steps).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub Saving_to_a_results_file_appends_a_row()
+        Dim file = Path.Combine(JobTests.Folder(), "results.csv")
+        IO.File.WriteAllLines(file, {JobTests.Header, "earlier row"})
+        Save(file, "key Return")
+        Assert.Equal({JobTests.Header, "earlier row", JobTests.Row}, IO.File.ReadAllLines(file))
+    End Sub
+
+    <Theory>
+    <InlineData("Return", True)>
+    <InlineData("n", False)>
+    Public Sub Saving_over_another_file_asks_before_overwriting_it(ByVal key As String, ByVal overwritten As Boolean)
+        Dim file = Path.Combine(JobTests.Folder(), "other.csv")
+        IO.File.WriteAllLines(file, {"other data"})
+        Save(file, "key Return", "File Exists", "key " & key)
+        Assert.Equal(If(overwritten, {JobTests.Header, JobTests.Row}, {"other data"}), IO.File.ReadAllLines(file))
+    End Sub
+
+    <Fact>
+    Public Sub Saving_to_a_file_held_open_says_it_is_already_open()
+        Dim file = Path.Combine(JobTests.Folder(), "results.csv")
+        IO.File.WriteAllLines(file, {JobTests.Header})
+        Using held As New FileStream(file, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+            Save(file, "key Return", "File Already Open", "key Return")
+        End Using
+        Assert.Equal({JobTests.Header}, IO.File.ReadAllLines(file))
+    End Sub
+
+    <Fact>
+    Public Sub Cancelling_the_first_save_writes_nothing()
+        Dim folder = JobTests.Folder()
+        Save(Path.Combine(folder, "results.csv"), "key Escape")
+        Assert.Empty(Directory.GetFiles(folder))
+    End Sub
+
 End Class
