@@ -11,7 +11,6 @@ Module Program
     Private ReadOnly ended As New ManualResetEvent(True)
     Private ui_thread As Thread
     Private invoker As Control
-    Private application As Global.CrimepicsII.My.MyApplication
 
     ReadOnly Property Forms As Global.CrimepicsII.My.MyProject.MyForms
         Get
@@ -127,7 +126,7 @@ Module Program
         ready.Set()
         Do
             start_signal.WaitOne()
-            application = New Global.CrimepicsII.My.MyApplication()
+            Dim application As New Global.CrimepicsII.My.MyApplication()
             application.Run(New String() {})
             ' The forms the program hid go with it, as they do when the program ends.
             For Each frm As Form In New ArrayList(Windows.Forms.Application.OpenForms)
