@@ -70,9 +70,9 @@ Public Class JobTests
                         Assert.True(f4.Visible)
                         Assert.False(Forms.Form3.Visible)
                         Assert.Equal("G = 51", f4.Label8.Text)
-                        Assert.Equal("51 18 9 12 30", Numbers(f4.Label8, f4.Label9, f4.Label10, f4.Label11, f4.Label12))
+                        Assert.Equal("51 18 9 12 30", Raw())
                         Assert.Equal("G = 7", f4.Label1.Text)
-                        Assert.Equal("7 8 5 5 6", Numbers(f4.Label1, f4.Label2, f4.Label3, f4.Label4, f4.Label5))
+                        Assert.Equal("7 8 5 5 6", Scaled())
                         Assert.Equal("Op ID: op", f4.Label13.Text)
                         Assert.Equal("Client ID: client", f4.Label14.Text)
                         Assert.Equal("Date: 01/02/2026", f4.Label15.Text)
@@ -85,12 +85,12 @@ Public Class JobTests
         Program.Run(Sub()
                         Score("12345123451234512345", "123412341234124")
                         Dim f4 = Forms.Form4
-                        Dim first_time = Numbers(f4.Label8, f4.Label9, f4.Label10, f4.Label11, f4.Label12, f4.Label1, f4.Label2, f4.Label3, f4.Label4, f4.Label5)
+                        Dim first_time = Raw() & " / " & Scaled()
                         f4.Button4.PerformClick()
                         Assert.False(f4.Visible)
                         Assert.True(Forms.Form3.Visible)
                         Forms.Form3.Button1.PerformClick()
-                        Assert.Equal(first_time, Numbers(f4.Label8, f4.Label9, f4.Label10, f4.Label11, f4.Label12, f4.Label1, f4.Label2, f4.Label3, f4.Label4, f4.Label5))
+                        Assert.Equal(first_time, Raw() & " / " & Scaled())
                         Assert.Equal("Op ID: op", f4.Label13.Text)
                         Assert.Equal("Client ID: client", f4.Label14.Text)
                         Assert.Equal("Date: 01/02/2026", f4.Label15.Text)
@@ -110,9 +110,7 @@ Public Class JobTests
     <Fact>
     Public Sub Save_writes_the_header_and_a_row_to_a_new_file()
         Dim file = Path.Combine(Folder(), "results.csv")
-        Program.Start()
-        Program.Run(Sub() Score(New String("3"c, 20), New String("2"c, 15)))
-        Answer(Forms.Form4.Button1, "Save to File", "type " & file, "Save to File", "key Return")
+        Save(file, "key Return")
         Assert.Equal({Header, Row}, IO.File.ReadAllLines(file))
     End Sub
 
@@ -124,16 +122,10 @@ Public Class JobTests
         Program.Run(Sub()
                         Score(New String("3"c, 20), New String("2"c, 15))
                         Dim f4 = Forms.Form4
-                        Dim places = New ArrayList()
-                        For Each ctl As Control In f4.Controls
-                            places.Add(ctl.Location)
-                        Next
+                        Dim places = Function() f4.Controls.Cast(Of Control)().Select(Function(ctl) ctl.Location).ToList()
+                        Dim before = places()
                         f4.Button2.PerformClick()
-                        Dim after = New ArrayList()
-                        For Each ctl As Control In f4.Controls
-                            after.Add(ctl.Location)
-                        Next
-                        Assert.Equal(places, after)
+                        Assert.Equal(before, places())
                         Assert.True(f4.Button1.Visible AndAlso f4.Button2.Visible AndAlso f4.Button3.Visible AndAlso f4.Button4.Visible)
                         Assert.False(f4.lab_cpics.Visible)
                     End Sub)
@@ -170,9 +162,8 @@ Public Class JobTests
                         Assert.True(Forms.Form1.Visible)
                         Assert.Same(Forms.Form1.op_id, Forms.Form1.ActiveControl)
                         Score("12345123451234512345", "123412341234124", "second")
-                        Dim f4 = Forms.Form4
-                        Assert.Equal("44 18 8 13 37", Numbers(f4.Label8, f4.Label9, f4.Label10, f4.Label11, f4.Label12))
-                        Assert.Equal("Client ID: second", f4.Label14.Text)
+                        Assert.Equal("44 18 8 13 37", Raw())
+                        Assert.Equal("Client ID: second", Forms.Form4.Label14.Text)
                     End Sub)
     End Sub
 
@@ -183,11 +174,7 @@ Public Class JobTests
     <InlineData(4)>
     Public Sub Quit_closing_any_window_ends_the_program(ByVal form As Integer)
         Program.Start()
-        Program.Run(Sub()
-                        If form > 1 Then Forms.Form1.Button1.PerformClick()
-                        If form > 2 Then Fill(Forms.Form2, New String("3"c, 20)) : Forms.Form2.Button1.PerformClick()
-                        If form > 3 Then Fill(Forms.Form3, New String("2"c, 15)) : Forms.Form3.Button1.PerformClick()
-                    End Sub)
+        Program.Run(Sub() Open(form))
         Xdotool("key alt+F4")
         Assert.True(HasEnded(5000))
     End Sub

@@ -115,9 +115,36 @@ Module Program
         Forms.Form3.Button1.PerformClick()
     End Sub
 
+    ''' <summary>Shows form 1, 2, 3 or 4 the way the Next buttons reach it, and returns it.</summary>
+    Function Open(ByVal form As Integer) As Form
+        If form > 1 Then Forms.Form1.Button1.PerformClick()
+        If form > 2 Then Fill(Forms.Form2, New String("3"c, 20)) : Forms.Form2.Button1.PerformClick()
+        If form > 3 Then Fill(Forms.Form3, New String("2"c, 15)) : Forms.Form3.Button1.PerformClick()
+        Return {CType(Forms.Form1, Form), Forms.Form2, Forms.Form3, Forms.Form4}(form - 1)
+    End Function
+
+    ''' <summary>Scores the example answers and saves them, answering the windows with steps.</summary>
+    Sub Save(ByVal file As String, ByVal ParamArray steps As String())
+        Start()
+        Run(Sub() Score(New String("3"c, 20), New String("2"c, 15)))
+        Answer(Forms.Form4.Button1, {"Save to File", "type " & file, "Save to File"}.Concat(steps).ToArray())
+    End Sub
+
     ''' <summary>The numbers that labels such as "G = 51" show, as "51 ...".</summary>
     Function Numbers(ByVal ParamArray labels As Label()) As String
         Return String.Join(" ", Array.ConvertAll(labels, Function(l) l.Text.Split("="c)(1).Trim()))
+    End Function
+
+    ''' <summary>Form4's raw scores G, A, V, E and P, as "51 18 9 12 30".</summary>
+    Function Raw() As String
+        Dim f4 = Forms.Form4
+        Return Numbers(f4.Label8, f4.Label9, f4.Label10, f4.Label11, f4.Label12)
+    End Function
+
+    ''' <summary>Form4's scaled scores G, A, V, E and P, as "7 8 5 5 6".</summary>
+    Function Scaled() As String
+        Dim f4 = Forms.Form4
+        Return Numbers(f4.Label1, f4.Label2, f4.Label3, f4.Label4, f4.Label5)
     End Function
 
     Private Sub Serve(ByVal ready As ManualResetEvent)

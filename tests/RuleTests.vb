@@ -1,15 +1,6 @@
 ''' <summary>The rules, branches and error paths that the jobs rest on.</summary>
 Public Class RuleTests
 
-    ''' <summary>Shows Form2 (form 2) or also Form3 (form 3), as Next does.</summary>
-    Private Shared Function Open(ByVal form As Integer) As Form
-        Forms.Form1.Button1.PerformClick()
-        If form = 2 Then Return Forms.Form2
-        Fill(Forms.Form2, New String("3"c, 20))
-        Forms.Form2.Button1.PerformClick()
-        Return Forms.Form3
-    End Function
-
     <Theory>
     <InlineData(2, "6", "5")>
     <InlineData(3, "5", "4")>
@@ -112,21 +103,13 @@ Public Class RuleTests
     <InlineData("45424334352344334421", "241441244133223", "54 19 13 16 40", "8 9 9 9 8")>
     <InlineData("45342453552455323332", "322344412131434", "55 19 13 16 41", "9 9 9 9 9")>
     <InlineData("55555551155555155515", "444444444444444", "85 30 15 20 60", "9 9 9 9 9")>
-    Public Sub Scores_are_summed_with_the_reversed_items_and_banded(ByVal answers_S As String, ByVal answers_P As String, ByVal raw As String, ByVal scaled As String)
+    Public Sub Scores_are_summed_with_the_reversed_items_and_banded(ByVal answers_S As String, ByVal answers_P As String, ByVal raw_scores As String, ByVal scaled_scores As String)
         Program.Start()
         Program.Run(Sub()
                         Score(answers_S, answers_P)
-                        Dim f4 = Forms.Form4
-                        Assert.Equal(raw, Numbers(f4.Label8, f4.Label9, f4.Label10, f4.Label11, f4.Label12))
-                        Assert.Equal(scaled, Numbers(f4.Label1, f4.Label2, f4.Label3, f4.Label4, f4.Label5))
+                        Assert.Equal(raw_scores, Raw())
+                        Assert.Equal(scaled_scores, Scaled())
                     End Sub)
-    End Sub
-
-    ''' <summary>Scores the example answers and saves them, answering the windows with steps.</summary>
-    Private Shared Sub Save(ByVal file As String, ByVal ParamArray steps As String())
-        Program.Start()
-        Program.Run(Sub() Score(New String("3"c, 20), New String("2"c, 15)))
-        Answer(Forms.Form4.Button1, {"Save to File", "type " & file, "Save to File"}.Concat(steps).ToArray())
     End Sub
 
     <Fact>
