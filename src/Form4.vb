@@ -108,7 +108,8 @@ Public Class Form4
         ' The overwrite prompt is off because an existing file is normally appended to. The header
         ' check below decides whether to ask.
         SaveFileDialog1.OverwritePrompt = False
-        SaveFileDialog1.ShowDialog()
+        ' The dialog keeps the last file's name, so a cancel must end here or the row goes there again.
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
 
         ' The header is kept twice. This copy ends with a newline for writing. The copy below has

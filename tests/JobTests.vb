@@ -112,6 +112,9 @@ Public Class JobTests
         Dim file = Path.Combine(Folder(), "results.csv")
         Save(file, "key Return")
         Assert.Equal({Header, Row}, IO.File.ReadAllLines(file))
+        ' Cancelling a later save dialog, which still holds this file's name, writes nothing.
+        Answer(Forms.Form4.Button1, "Save to File", "key Escape")
+        Assert.Equal({Header, Row}, IO.File.ReadAllLines(file))
     End Sub
 
     <Fact>
