@@ -1,4 +1,5 @@
 ''' <summary>One short test for each job in shared/JOBS.md, through the program's own forms.</summary>
+<Collection("Program")>
 Public Class JobTests
 
     <Fact>

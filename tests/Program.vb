@@ -28,10 +28,7 @@ Module Program
             ui_thread.Start()
             ready.WaitOne()
         End If
-        If Not HasEnded(0) Then
-            invoker.BeginInvoke(New Action(AddressOf Windows.Forms.Application.ExitThread))
-            Assert.True(HasEnded(10000))
-        End If
+        Finish()
         ' A new program starts with its shared values unset.
         For Each field In GetType(Global.CrimepicsII.SharedValues).GetFields()
             Dim answers = TryCast(field.GetValue(Nothing), Array)
@@ -40,6 +37,14 @@ Module Program
         ended.Reset()
         start_signal.Set()
         Until(Function() Form.ActiveForm IsNot Nothing)
+    End Sub
+
+    ''' <summary>Ends the program if one is running.</summary>
+    Sub Finish()
+        If Not HasEnded(0) Then
+            invoker.BeginInvoke(New Action(AddressOf Windows.Forms.Application.ExitThread))
+            Assert.True(HasEnded(10000))
+        End If
     End Sub
 
     ''' <summary>
@@ -71,7 +76,7 @@ Module Program
         Dim click = invoker.BeginInvoke(New Action(AddressOf button.PerformClick))
         For i = 0 To steps.Length - 1 Step 2
             Dim title = steps(i)
-            Until(Function() Form.ActiveForm IsNot Nothing AndAlso Form.ActiveForm.Text = title)
+            Until(Function() Form.ActiveForm?.Text = title)
             Thread.Sleep(300)
             Xdotool(steps(i + 1))
         Next
@@ -155,11 +160,36 @@ Module Program
             start_signal.WaitOne()
             Dim application As New Global.CrimepicsII.My.MyApplication()
             application.Run(New String() {})
-            ' The forms the program hid go with it, as they do when the program ends.
-            For Each frm As Form In New ArrayList(Windows.Forms.Application.OpenForms)
-                frm.Dispose()
+            ' The forms the program made go with it, as they do when the program ends, and with
+            ' them the windows they own (such as the save dialog's); one left for the finalizer
+            ' at exit, when the display is gone, would crash the runner.
+            Dim made = Global.CrimepicsII.My.MyProject.Forms
+            For Each frm As Form In {made.m_Form1, made.m_Form2, made.m_Form3, made.m_Form4}
+                If frm IsNot Nothing Then
+                    For Each owned In frm.OwnedForms
+                        owned.Dispose()
+                    Next
+                    frm.Dispose()
+                End If
             Next
             ended.Set()
         Loop
     End Sub
 End Module
+
+''' <summary>
+''' Ends the program that the last test left running, so that none of its forms is left for the
+''' finalizer when the runner exits, with the display gone.
+''' </summary>
+<CollectionDefinition("Program")>
+Public Class ProgramCollection
+    Implements ICollectionFixture(Of ProgramEnd)
+End Class
+
+Public Class ProgramEnd
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Program.Finish()
+    End Sub
+End Class

@@ -1,4 +1,5 @@
 ''' <summary>The rules, branches and error paths that the jobs rest on.</summary>
+<Collection("Program")>
 Public Class RuleTests
 
     <Theory>
