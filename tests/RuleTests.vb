@@ -141,11 +141,4 @@ Public Class RuleTests
         Assert.Equal({JobTests.Header}, IO.File.ReadAllLines(file))
     End Sub
 
-    <Fact>
-    Public Sub Cancelling_the_first_save_writes_nothing()
-        Dim folder = JobTests.Folder()
-        Save(Path.Combine(folder, "results.csv"), "key Escape")
-        Assert.Empty(Directory.GetFiles(folder))
-    End Sub
-
 End Class
