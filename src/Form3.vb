@@ -30,23 +30,22 @@ Public Class Form3
     End Sub
     ''' <summary>
     ''' Shows both warnings while any flag in bool_entry_error is set. Otherwise it hides them and
-    ''' sets bool_finished only if no TextBox directly on the form is empty. bool_no_error ends True
-    ''' when a flag is set.
+    ''' sets bool_finished only if no TextBox directly on the form is empty.
     ''' </summary>
     Private Sub check_for_errors()
-        Dim bool_no_error As Boolean
+        Dim bool_entry_error_present As Boolean
         Dim int_counter As Integer
         ' Cleared first so a True left by an earlier call or handler cannot let Next proceed.
         bool_finished = False
-        bool_no_error = False
+        bool_entry_error_present = False
         For int_counter = 0 To 14
             If bool_entry_error(int_counter) = True Then
-                bool_no_error = True
+                bool_entry_error_present = True
                 lab_warning_first.Visible = True
                 lab_warning_second.Visible = True
             End If
         Next int_counter
-        If bool_no_error = False Then
+        If bool_entry_error_present = False Then
             lab_warning_first.Visible = False
             lab_warning_second.Visible = False
             Dim bool_is_blank As Boolean
