@@ -191,11 +191,9 @@ Public Class Form4
         ' that much, so lab_cpics, placed at y = -41, lands at y = 0 as a printed title. Buttons
         ' are not moved because they are hidden first and never appear on the sheet.
         Dim delta As Point = New Point(0, 41)
-        Dim tmp_point As Point
         For Each ctrl As Control In Me.Controls
             If TypeOf ctrl Is Label Or TypeOf ctrl Is PictureBox Then
-                tmp_point = ctrl.Location
-                ctrl.Location = tmp_point + delta
+                ctrl.Location = ctrl.Location + delta
 
             End If
 
@@ -209,8 +207,7 @@ Public Class Form4
         ' lab_cpics goes back off screen.
         For Each ctrl As Control In Me.Controls
             If TypeOf ctrl Is Label Or TypeOf ctrl Is PictureBox Then
-                tmp_point = ctrl.Location
-                ctrl.Location = tmp_point - delta
+                ctrl.Location = ctrl.Location - delta
 
             End If
         Next
