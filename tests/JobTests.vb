@@ -1,4 +1,4 @@
-''' <summary>One short test for each job in shared/JOBS.md, through the program's own forms.</summary>
+''' <summary>One short test for each thing the operator does, through the program's own forms.</summary>
 <Collection("Program")>
 Public Class JobTests
 

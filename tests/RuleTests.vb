@@ -1,4 +1,4 @@
-''' <summary>The rules, branches and error paths that the jobs rest on.</summary>
+''' <summary>The answer checks, moving between boxes and forms, the score bands and the save branches.</summary>
 <Collection("Program")>
 Public Class RuleTests
 
